@@ -4,7 +4,7 @@ Imports OpenQA.Selenium.Support.UI
 Imports Xunit
 
 ' A clerk's round in headless Chromium: TPA lookup, bill dates from the pickers, search, a
-' patient's photo, Select All, Create Batch.
+' patient's photo, Select All, Create Batch, Clear.
 <Collection("Site")>
 Public Class BrowserTests
     Implements IDisposable
@@ -56,6 +56,9 @@ Public Class BrowserTests
         Assert.Equal("Batch 1 created with 4 claims.", message.Text)
         message.Accept()
         Assert.Equal("", ListedBills())
+        browser.FindElement(By.CssSelector("input[id$='btnClear']")).Click()
+        wait.Until(Function(b) b.FindElement(By.CssSelector(".TPANAME")).GetDomProperty("value") = "")
+        Assert.Equal("", browser.FindElement(By.CssSelector(".TPACODE")).GetDomProperty("value"))
     End Sub
 
     Private Shared Function ExpectedAlert(browser As IWebDriver) As IAlert
