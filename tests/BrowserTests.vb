@@ -20,6 +20,7 @@ Public Class BrowserTests
                              "--user-data-dir=" & IO.Directory.CreateTempSubdirectory().FullName)
         browser = New ChromeDriver(ChromeDriverService.CreateDefaultService("/usr/bin", "chromedriver"), options)
         wait = New WebDriverWait(browser, TimeSpan.FromSeconds(20))
+        wait.IgnoreExceptionTypes(GetType(StaleElementReferenceException))
     End Sub
 
     Private Sub PickDate(input As String, month As Integer, day As Integer)
