@@ -5,6 +5,7 @@ Public Class Insurance_SubmissionClaims
     Inherits System.Web.UI.Page
 
     Private Const DateFormat As String = "dd MMM yyyy"
+    Private claimsData As DataSet
 
     Protected WithEvents btnGenerate As Button
     Protected WithEvents lblSelect As Label
@@ -130,9 +131,16 @@ Public Class Insurance_SubmissionClaims
     ' The claims of the chosen type that are in no batch and pass every filter of the search form,
     ' by bill date and bill #, numbered from 1, with their amounts and status ready to show.
     Private Function FindClaims(ByVal claims As DataTable) As DataTable
+        Dim fromDate As Date = Date.ParseExact(FDate.Value, DateFormat, CultureInfo.InvariantCulture)
+        Dim toDate As Date = Date.ParseExact(TDate.Value, DateFormat, CultureInfo.InvariantCulture)
+        Dim modules As New List(Of String)
+        If chkIp.Checked Then modules.Add("IP")
+        If chkPharmacy.Checked Then modules.Add("Pharmacy")
+        If chkOP.Checked Then modules.Add("OP")
+        If chkBilling.Checked Then modules.Add("Billing")
         Dim found As DataTable = claims.Clone()
         For Each claim As DataRow In claims.Rows
-            If IsListed(claim) Then found.ImportRow(claim)
+            If IsListed(claim, fromDate, toDate, modules) Then found.ImportRow(claim)
         Next
         found.DefaultView.Sort = "OPDATE, OPNO"
         found = found.DefaultView.ToTable()
@@ -151,16 +159,10 @@ Public Class Insurance_SubmissionClaims
         Return found
     End Function
 
-    Private Function IsListed(ByVal claim As DataRow) As Boolean
+    Private Function IsListed(ByVal claim As DataRow, ByVal fromDate As Date, ByVal toDate As Date, ByVal modules As List(Of String)) As Boolean
         Dim billDate As Date = CDate(claim("OPDATE")).Date
-        Dim modules As New List(Of String)
-        If chkIp.Checked Then modules.Add("IP")
-        If chkPharmacy.Checked Then modules.Add("Pharmacy")
-        If chkOP.Checked Then modules.Add("OP")
-        If chkBilling.Checked Then modules.Add("Billing")
         Return claim.IsNull("BatchNo") AndAlso claim("SubType").ToString() = rdSubtype.SelectedValue _
-            AndAlso billDate >= Date.ParseExact(FDate.Value, DateFormat, CultureInfo.InvariantCulture) _
-            AndAlso billDate <= Date.ParseExact(TDate.Value, DateFormat, CultureInfo.InvariantCulture) _
+            AndAlso billDate >= fromDate AndAlso billDate <= toDate _
             AndAlso (hidTPACode.Value = "" OrElse claim("TPCODE").ToString() = hidTPACode.Value) _
             AndAlso (hidInsCode.Value = "" OrElse claim("INSURANCECODE").ToString() = hidInsCode.Value) _
             AndAlso (hidcustCode.Value = "" OrElse claim("CUCODE").ToString() = hidcustCode.Value) _
@@ -238,10 +240,13 @@ Public Class Insurance_SubmissionClaims
         Return Server.MapPath(WebConfigurationManager.AppSettings("ClaimsData"))
     End Function
 
+    ' The claims data, read from its file once a request.
     Private Function LoadClaims() As DataSet
-        Dim data As New DataSet()
-        data.ReadXml(DataFile())
-        Return data
+        If claimsData Is Nothing Then
+            claimsData = New DataSet()
+            claimsData.ReadXml(DataFile())
+        End If
+        Return claimsData
     End Function
 
 End Class
