@@ -11,9 +11,7 @@ Public Class BatchTests
     End Sub
 
     Private Shared Function SearchAll(type As String) As PageForm
-        Dim page As New PageForm()
-        page.Search("FDate", "01 Nov 2026", "TDate", "31 Dec 2026", "rdSubtype", type)
-        Return page
+        Return PageForm.SearchAll("rdSubtype", type)
     End Function
 
     Private Shared Sub CreateBatch(page As PageForm, ParamArray bills As String())

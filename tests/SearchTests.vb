@@ -7,15 +7,9 @@ Public Class SearchTests
         site.ResetData()
     End Sub
 
-    Private Shared Function SearchAll(ParamArray changes As String()) As PageForm
-        Dim page As New PageForm()
-        page.Search({"FDate", "01 Nov 2026", "TDate", "31 Dec 2026"}.Concat(changes).ToArray())
-        Return page
-    End Function
-
     <Fact>
     Public Sub SearchListsTheMatchingClaimsWithTheirCounts()
-        Dim page As PageForm = SearchAll("hidTPACode", "TP01", "chkOP", "on", "chkPharmacy", "on")
+        Dim page As PageForm = PageForm.SearchAll("hidTPACode", "TP01", "chkOP", "on", "chkPharmacy", "on")
         Assert.Equal({"B1001", "B1007", "B1012"}, page.Bills())
         Assert.Equal(page.Bills(), page.GridBills())
         Assert.Equal("1 2 0 3", page.Counts())
@@ -30,7 +24,7 @@ Public Class SearchTests
         Dim first As New PageForm()
         Dim today As String = Date.Today.ToString("dd MMM yyyy", CultureInfo.InvariantCulture)
         Assert.Equal({today, today, "S"}, {first.InputValue("FDate"), first.InputValue("TDate"), first.InputValue("hdnSubtype")})
-        Dim page As PageForm = SearchAll("hidTPACode", "TP01", "Div_TPAName", "Apex Health TPA", "txtSearch", "PT1001", "rdSubtype", "R", "chkIp", "on")
+        Dim page As PageForm = PageForm.SearchAll("hidTPACode", "TP01", "Div_TPAName", "Apex Health TPA", "txtSearch", "PT1001", "rdSubtype", "R", "chkIp", "on")
         page.Post("btnNewClear")
         Assert.Empty(page.Bills())
         Assert.Equal("0 0 0 0", page.Counts())
@@ -45,7 +39,7 @@ Public Class SearchTests
     <InlineData("hidcustCode", "CU02", "B1002 B1009 B1012 B1014")>
     <InlineData("chkBilling", "on", "B1004 B1009 B1014")>
     Public Sub EachFilterKeepsOnlyItsClaims(field As String, value As String, bills As String)
-        Assert.Equal(bills, String.Join(" ", SearchAll(field, value).Bills()))
+        Assert.Equal(bills, String.Join(" ", PageForm.SearchAll(field, value).Bills()))
     End Sub
 
     <Fact>
@@ -60,19 +54,19 @@ Public Class SearchTests
     <InlineData("PatientName", "mathew", "B1002 B1009 B1014")>
     <InlineData("BillNo", "B1010", "B1010")>
     Public Sub SearchTextMatchesTheChosenField(searchField As String, text As String, bills As String)
-        Assert.Equal(bills, String.Join(" ", SearchAll("ddlSearch", searchField, "txtSearch", text).Bills()))
+        Assert.Equal(bills, String.Join(" ", PageForm.SearchAll("ddlSearch", searchField, "txtSearch", text).Bills()))
     End Sub
 
     <Fact>
     Public Sub ResubmissionListsOnlyResubmittedClaims()
-        Dim page As PageForm = SearchAll("rdSubtype", "R")
+        Dim page As PageForm = PageForm.SearchAll("rdSubtype", "R")
         Assert.Equal({"B1005", "B1008", "B1011", "B1013"}, page.Bills())
         Assert.Equal("R", page.InputValue("hdnSubtype"))
     End Sub
 
     <Fact>
     Public Sub NoMatchSaysSoAndListsNothing()
-        Dim page As PageForm = SearchAll("ddlSearch", "PatientName", "txtSearch", "x' OR '1'='1")
+        Dim page As PageForm = PageForm.SearchAll("ddlSearch", "PatientName", "txtSearch", "x' OR '1'='1")
         Assert.Empty(page.Bills())
         Assert.Empty(page.GridBills())
         Assert.Equal("0 0 0 0", page.Counts())

@@ -84,6 +84,13 @@ Public Class PageForm
         Post("btnNewSearch", changes)
     End Sub
 
+    ' A new page searched over all the shipped bill dates, November and December 2026.
+    Public Shared Function SearchAll(ParamArray changes As String()) As PageForm
+        Dim page As New PageForm()
+        page.Search({"FDate", "01 Nov 2026", "TDate", "31 Dec 2026"}.Concat(changes).ToArray())
+        Return page
+    End Function
+
     ' What the form sends: text and hidden inputs, ticked boxes and radios, chosen options.
     Private Function Fields() As Dictionary(Of String, String)
         Dim form As New Dictionary(Of String, String)
