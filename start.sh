@@ -2,6 +2,7 @@
 # Builds the site and serves it on http://127.0.0.1:$PORT/ until stopped: Debian's nginx in front
 # of fastcgi-mono-server4, both on 127.0.0.1. Settings: PORT (8080), FASTCGI_PORT (PORT + 1000);
 # SITE, when given, is a folder that gets a copy of the built site and is served instead of src/.
+# Its App_Data/ (the claims) and bin/ are not served.
 set -euo pipefail
 cd "$(dirname "$0")"
 PORT=${PORT:-8080}
@@ -23,6 +24,7 @@ http {
     server {
         listen 127.0.0.1:$PORT;
         root $SITE;
+        location ~ ^/(App_Data|bin)/ { return 404; }
         location / {
             include /etc/nginx/fastcgi_params;
             fastcgi_param PATH_INFO "";

@@ -19,4 +19,13 @@ Public Class PageTests
         Assert.Contains("txtSearch", page.Html)
         Assert.Equal("0 0 0 0", page.Counts())
     End Sub
+
+    <Fact>
+    Public Sub TheSiteServesNeitherTheClaimsDataNorTheBuild()
+        Using client As New Net.Http.HttpClient()
+            For Each file As String In {"App_Data/Claims.xml", "bin/App.dll"}
+                Assert.Equal(Net.HttpStatusCode.NotFound, client.GetAsync("http://127.0.0.1:" & Site.Port & "/" & file).Result.StatusCode)
+            Next
+        End Using
+    End Sub
 End Class
