@@ -74,7 +74,8 @@ Public Class Insurance_SubmissionClaims
         ShowClaims(FindClaims(LoadClaims().Tables("Claim")))
     End Sub
 
-    ' Create Batch: the claims ticked in the grid become the next batch, and leave the lists.
+    ' Create Batch: the claims ticked in the grid that are in no batch yet become the next batch, and
+    ' leave the lists.
     Protected Sub btnGenerate_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnGenerate.Click
         Dim data As DataSet = LoadClaims()
         Dim ticked As New List(Of DataRow)
@@ -83,7 +84,7 @@ Public Class Insurance_SubmissionClaims
                 Dim keys As DataKey = grdBatch.DataKeys(row.RowIndex)
                 For Each claim As DataRow In data.Tables("Claim").Rows
                     If claim("OPC_SLNO").ToString() = keys("OPC_SLNO").ToString() AndAlso claim("OPNO").ToString() = keys("OPNO").ToString() _
-                        AndAlso claim("INSSLNO").ToString() = keys("INSSLNO").ToString() Then ticked.Add(claim)
+                        AndAlso claim("INSSLNO").ToString() = keys("INSSLNO").ToString() AndAlso claim.IsNull("BatchNo") Then ticked.Add(claim)
                 Next
             End If
         Next

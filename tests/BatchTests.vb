@@ -57,6 +57,18 @@ Public Class BatchTests
     End Sub
 
     <Fact>
+    Public Sub ClaimBatchedFromAnotherPageStaysInItsBatch()
+        Dim first As PageForm = SearchAll("S")
+        Dim second As PageForm = SearchAll("S")
+        CreateBatch(first, "B1001")
+        CreateBatch(second, "B1001", "B1003")
+        Assert.Equal("Batch 2 created with 1 claims.", second.Message())
+        Dim data As DataSet = StoredData()
+        Assert.Equal({"B1001 1", "B1003 2"}, data.Tables("Claim").Rows.Cast(Of DataRow)().Where(Function(c) Not c.IsNull("BatchNo")).Select(Function(c) c("OPNO").ToString() & " " & c("BatchNo").ToString()))
+        Assert.Equal({"1", "1"}, data.Tables("Batch").Rows.Cast(Of DataRow)().Select(Function(b) b("ClaimCount").ToString()))
+    End Sub
+
+    <Fact>
     Public Sub BatchedClaimShowsUnderNeitherType()
         Dim page As PageForm = SearchAll("R")
         CreateBatch(page, "B1008")
