@@ -3,7 +3,7 @@ Imports OpenQA.Selenium.Chrome
 Imports OpenQA.Selenium.Support.UI
 Imports Xunit
 
-' A clerk's round in headless Chromium: TPA lookup, bill dates from the pickers, search, a
+' A clerk's round in headless Chromium: insurance and TPA lookups, bill dates from the pickers, search, a
 ' patient's photo, Select All, Create Batch, Clear.
 <Collection("Site")>
 Public Class BrowserTests
@@ -30,6 +30,11 @@ Public Class BrowserTests
         browser.FindElement(By.XPath("//table[contains(@class,'ui-datepicker-calendar')]//a[text()='" & day & "']")).Click()
     End Sub
 
+    Private Sub PickFromLookup(input As String, text As String)
+        browser.FindElement(By.CssSelector(input)).SendKeys(text)
+        wait.Until(Function(b) b.FindElements(By.CssSelector(".ui-autocomplete li")).FirstOrDefault(Function(item) item.Displayed)).Click()
+    End Sub
+
     Private Function ListedBills() As String
         Return String.Join(" ", browser.FindElements(By.CssSelector("input[id*='hidBillNO']")).Select(Function(e) e.GetDomProperty("value")))
     End Function
@@ -37,9 +42,11 @@ Public Class BrowserTests
     <Fact>
     Public Sub ClerkFindsATpasClaimsAndBatchesThem()
         browser.Navigate().GoToUrl(Site.Url)
-        browser.FindElement(By.CssSelector(".TPANAME")).SendKeys("apex")
-        wait.Until(Function(b) b.FindElement(By.CssSelector(".ui-autocomplete li")).Displayed)
-        browser.FindElement(By.CssSelector(".ui-autocomplete li")).Click()
+        PickFromLookup(".TXTINSURANCE", "gulf")
+        Assert.Equal("IN02", browser.FindElement(By.CssSelector(".INSCODE")).GetDomProperty("value"))
+        browser.FindElement(By.CssSelector(".TXTINSURANCE")).SendKeys(" x")
+        Assert.Equal("", browser.FindElement(By.CssSelector(".INSCODE")).GetDomProperty("value"))
+        PickFromLookup(".TPANAME", "apex")
         Assert.Equal("Apex Health TPA", browser.FindElement(By.CssSelector(".TPANAME")).GetDomProperty("value"))
         Assert.Equal("TP01", browser.FindElement(By.CssSelector(".TPACODE")).GetDomProperty("value"))
         PickDate(".FDATE", 10, 1)
