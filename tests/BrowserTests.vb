@@ -3,8 +3,8 @@ Imports OpenQA.Selenium.Chrome
 Imports OpenQA.Selenium.Support.UI
 Imports Xunit
 
-' A clerk's round in headless Chromium: insurance and TPA lookups, bill dates from the pickers, search, a
-' patient's photo, Select All, Create Batch, Clear.
+' A clerk's round in headless Chromium: insurance and TPA lookups, bill dates from the pickers,
+' search, a patient's photo, Select All, Create Batch, Clear.
 <Collection("Site")>
 Public Class BrowserTests
     Implements IDisposable
