@@ -12,135 +12,114 @@ Partial Public Class insurance_submissionclaims_aspx
 
     <Global.System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlhdnPrintMN() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hdnPrintMN = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         CType(ctrl, IAttributeAccessor).SetAttribute("class", "hdnPrintMN")
         ctrl.ID = "hdnPrintMN"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlhdnPrintSlNo() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hdnPrintSlNo = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         CType(ctrl, IAttributeAccessor).SetAttribute("class", "hdnPrintSlNo")
         ctrl.ID = "hdnPrintSlNo"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlhdnPrintdetails() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hdnPrintdetails = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         CType(ctrl, IAttributeAccessor).SetAttribute("class", "hdnPrintdetails")
         ctrl.ID = "hdnPrintdetails"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlhdnPtNo() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hdnPtNo = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         CType(ctrl, IAttributeAccessor).SetAttribute("class", "hdnPtNo")
         ctrl.ID = "hdnPtNo"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlhdnInsCode() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hdnInsCode = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         CType(ctrl, IAttributeAccessor).SetAttribute("class", "hdnInsCode")
         ctrl.ID = "hdnInsCode"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlhdncustCode() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hdncustCode = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         CType(ctrl, IAttributeAccessor).SetAttribute("class", "hdncustCode")
         ctrl.ID = "hdncustCode"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlhdnTPCode() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hdnTPCode = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         CType(ctrl, IAttributeAccessor).SetAttribute("class", "hdnTPCode")
         ctrl.ID = "hdnTPCode"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlhdnCheck() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hdnCheck = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         CType(ctrl, IAttributeAccessor).SetAttribute("class", "hdnCheck")
         ctrl.ID = "hdnCheck"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlhdndecimal() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hdndecimal = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hdndecimal"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlhidpt() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hidpt = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidpt"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlMsgButton() As Button
-        Dim result As Button
         Dim ctrl As Button = New Button()
         MsgButton = ctrl
         ctrl.TemplateControl = Me
@@ -149,52 +128,44 @@ Partial Public Class insurance_submissionclaims_aspx
         ctrl.Text = ""
         ctrl.CssClass = "NewButton"
         CType(ctrl, IAttributeAccessor).SetAttribute("Style", "padding: 5px; height: 37px; width: 100px; top: 0px; left: 0px; display: none")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControl__control17() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("span")
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("style", "vertical-align:-webkit-baseline-middle")
         CType(ctrl, IAttributeAccessor).SetAttribute("class", "sub")
         Dim parser As IParserAccessor = ctrl
         parser.AddParsedSubObject(New LiteralControl("Bills For Submission"))
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControl__control18() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("span")
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("style", "vertical-align:-webkit-baseline-middle")
         CType(ctrl, IAttributeAccessor).SetAttribute("class", "sub")
         Dim parser As IParserAccessor = ctrl
         parser.AddParsedSubObject(New LiteralControl("Bills for Re-Submission"))
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlDivNoContent() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("div")
         DivNoContent = ctrl
         ctrl.ID = "DivNoContent"
         CType(ctrl, IAttributeAccessor).SetAttribute("style", "height: 190px; top: -302px; left: 0px;")
         Dim parser As IParserAccessor = ctrl
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                "))
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlDivContentClaims() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("div")
         DivContentClaims = ctrl
         ctrl.TemplateControl = Me
@@ -206,8 +177,7 @@ Partial Public Class insurance_submissionclaims_aspx
         child = __BuildControlDivNoContent()
         parser.AddParsedSubObject(child)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            "))
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()> _
@@ -218,7 +188,6 @@ Partial Public Class insurance_submissionclaims_aspx
 
     <Global.System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControl__control22() As DataBoundLiteralControl
-        Dim result As DataBoundLiteralControl
         Dim ctrl As DataBoundLiteralControl = New DataBoundLiteralControl(4, 3)
         ctrl.TemplateControl = Me
         ctrl.SetStaticString(0, vbCrLf & "                                            <tr class=' ")
@@ -226,8 +195,7 @@ Partial Public Class insurance_submissionclaims_aspx
         ctrl.SetStaticString(2, "'" & vbCrLf & "                                                style=""height: 30px; cursor: pointer;"">" & vbCrLf & "                                                <td style=""width: 2%;"" align=""left "">" & vbCrLf & "                                                    ")
         ctrl.SetStaticString(3, vbCrLf & "                                                    ")
         AddHandler ctrl.DataBinding, AddressOf __DataBind__control22
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     Public Sub __DataBind__control22(ByVal sender As Object, ByVal e As EventArgs)
@@ -241,14 +209,12 @@ Partial Public Class insurance_submissionclaims_aspx
 
     <Global.System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControl__control23() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidSLno"
         AddHandler ctrl.DataBinding, AddressOf __DataBinding__control23
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     Public Sub __DataBinding__control23(ByVal sender As Object, ByVal e As EventArgs)
@@ -260,14 +226,12 @@ Partial Public Class insurance_submissionclaims_aspx
 
     <Global.System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControl__control24() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidSerialModule"
         AddHandler ctrl.DataBinding, AddressOf __DataBinding__control24
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     Public Sub __DataBinding__control24(ByVal sender As Object, ByVal e As EventArgs)
@@ -279,14 +243,12 @@ Partial Public Class insurance_submissionclaims_aspx
 
     <Global.System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControl__control25() As DataBoundLiteralControl
-        Dim result As DataBoundLiteralControl
         Dim ctrl As DataBoundLiteralControl = New DataBoundLiteralControl(2, 1)
         ctrl.TemplateControl = Me
         ctrl.SetStaticString(0, vbCrLf & "                                                </td>" & vbCrLf & "                                                <td style=""width: 5%;"" align=""left"">" & vbCrLf & "                                                    ")
         ctrl.SetStaticString(1, vbCrLf & "                                                    ")
         AddHandler ctrl.DataBinding, AddressOf __DataBind__control25
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     Public Sub __DataBind__control25(ByVal sender As Object, ByVal e As EventArgs)
@@ -298,14 +260,12 @@ Partial Public Class insurance_submissionclaims_aspx
 
     <Global.System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControl__control26() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidModule"
         AddHandler ctrl.DataBinding, AddressOf __DataBinding__control26
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     Public Sub __DataBinding__control26(ByVal sender As Object, ByVal e As EventArgs)
@@ -317,14 +277,12 @@ Partial Public Class insurance_submissionclaims_aspx
 
     <Global.System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControl__control27() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidBill"
         AddHandler ctrl.DataBinding, AddressOf __DataBinding__control27
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     Public Sub __DataBinding__control27(ByVal sender As Object, ByVal e As EventArgs)
@@ -336,14 +294,12 @@ Partial Public Class insurance_submissionclaims_aspx
 
     <Global.System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControl__control28() As DataBoundLiteralControl
-        Dim result As DataBoundLiteralControl
         Dim ctrl As DataBoundLiteralControl = New DataBoundLiteralControl(2, 1)
         ctrl.TemplateControl = Me
         ctrl.SetStaticString(0, vbCrLf & "                                                </td>" & vbCrLf & "                                                <td style=""width: 6%; white-space: normal;"" align=""left"">" & vbCrLf & "                                                    ")
         ctrl.SetStaticString(1, vbCrLf & "                                                    ")
         AddHandler ctrl.DataBinding, AddressOf __DataBind__control28
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     Public Sub __DataBind__control28(ByVal sender As Object, ByVal e As EventArgs)
@@ -355,14 +311,12 @@ Partial Public Class insurance_submissionclaims_aspx
 
     <Global.System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControl__control29() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidPTNO"
         AddHandler ctrl.DataBinding, AddressOf __DataBinding__control29
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     Public Sub __DataBinding__control29(ByVal sender As Object, ByVal e As EventArgs)
@@ -374,7 +328,6 @@ Partial Public Class insurance_submissionclaims_aspx
 
     <Global.System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControl__control30() As DataBoundLiteralControl
-        Dim result As DataBoundLiteralControl
         Dim ctrl As DataBoundLiteralControl = New DataBoundLiteralControl(4, 3)
         ctrl.TemplateControl = Me
         ctrl.SetStaticString(0, vbCrLf & "                                                </td>" & vbCrLf & "                                                <td style=""width:6%;"" class=""PInfoTd"">" & vbCrLf & "                                                    " & vbCrLf & "                                                    <img id=""imgPatient"" class=""PLink"" style=""width: 20px;"" data-ptno='")
@@ -382,8 +335,7 @@ Partial Public Class insurance_submissionclaims_aspx
         ctrl.SetStaticString(2, "' />" & vbCrLf & "                                                    <div  style=""max-width: 100px;"" class="" spnPatientName"" >")
         ctrl.SetStaticString(3, "</div>" & vbCrLf & "                                                    ")
         AddHandler ctrl.DataBinding, AddressOf __DataBind__control30
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     Public Sub __DataBind__control30(ByVal sender As Object, ByVal e As EventArgs)
@@ -397,14 +349,12 @@ Partial Public Class insurance_submissionclaims_aspx
 
     <Global.System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControl__control31() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidPatientName"
         AddHandler ctrl.DataBinding, AddressOf __DataBinding__control31
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     Public Sub __DataBinding__control31(ByVal sender As Object, ByVal e As EventArgs)
@@ -416,14 +366,12 @@ Partial Public Class insurance_submissionclaims_aspx
 
     <Global.System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControl__control32() As DataBoundLiteralControl
-        Dim result As DataBoundLiteralControl
         Dim ctrl As DataBoundLiteralControl = New DataBoundLiteralControl(2, 1)
         ctrl.TemplateControl = Me
         ctrl.SetStaticString(0, vbCrLf & "                                                </td>" & vbCrLf & "                                                <td style=""width: 6%;"" align=""left"">" & vbCrLf & "                                                    ")
         ctrl.SetStaticString(1, vbCrLf & "                                                    ")
         AddHandler ctrl.DataBinding, AddressOf __DataBind__control32
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     Public Sub __DataBind__control32(ByVal sender As Object, ByVal e As EventArgs)
@@ -435,14 +383,12 @@ Partial Public Class insurance_submissionclaims_aspx
 
     <Global.System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControl__control33() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidBillDate"
         AddHandler ctrl.DataBinding, AddressOf __DataBinding__control33
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 End Class
 End Namespace

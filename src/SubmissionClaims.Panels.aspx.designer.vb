@@ -49,7 +49,6 @@ Partial Public Class insurance_submissionclaims_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlgrdBatch() As GridView
-        Dim result As GridView
         Dim grid As GridView = New GridView()
         grdBatch = grid
         grid.TemplateControl = Me
@@ -76,8 +75,7 @@ Partial Public Class insurance_submissionclaims_aspx
         __BuildControl__control70(grid.PagerSettings)
         __BuildControl__control71(grid.PagerStyle)
         __BuildControl__control72(grid.Columns)
-        result = grid
-        Return result
+        Return grid
     End Function
 
     <DebuggerNonUserCode()>
@@ -96,15 +94,13 @@ Partial Public Class insurance_submissionclaims_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlUpdatePanel2() As UpdatePanel
-        Dim result As UpdatePanel
         Dim panel As UpdatePanel = New UpdatePanel()
         UpdatePanel2 = panel
         panel.TemplateControl = Me
         panel.ContentTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control19))
         panel.ID = "UpdatePanel2"
         DirectCast(panel, IAttributeAccessor).SetAttribute("Style", "display:flex;")
-        result = panel
-        Return result
+        Return panel
     End Function
 
     <DebuggerNonUserCode()>
@@ -278,19 +274,16 @@ Partial Public Class insurance_submissionclaims_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlUpdatePanel1() As UpdatePanel
-        Dim result As UpdatePanel
         Dim panel As UpdatePanel = New UpdatePanel()
         UpdatePanel1 = panel
         panel.ContentTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control2))
         panel.ID = "UpdatePanel1"
         DirectCast(panel, IAttributeAccessor).SetAttribute("style", "margin-top: 4px; ")
-        result = panel
-        Return result
+        Return panel
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlAppSearch() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim div As HtmlGenericControl = New HtmlGenericControl("div")
         AppSearch = div
         div.TemplateControl = Me
@@ -302,13 +295,11 @@ Partial Public Class insurance_submissionclaims_aspx
         panel = __BuildControlUpdatePanel1()
         parser.AddParsedSubObject(panel)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "            "))
-        result = div
-        Return result
+        Return div
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControldivHigReq() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim div As HtmlGenericControl = New HtmlGenericControl("div")
         divHigReq = div
         div.TemplateControl = Me
@@ -317,13 +308,11 @@ Partial Public Class insurance_submissionclaims_aspx
         div.ClientIDMode = ClientIDMode.Static
         Dim parser As IParserAccessor = div
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                    0" & vbCrLf & "                                "))
-        result = div
-        Return result
+        Return div
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControldivLowReq() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim div As HtmlGenericControl = New HtmlGenericControl("div")
         divLowReq = div
         div.TemplateControl = Me
@@ -332,13 +321,11 @@ Partial Public Class insurance_submissionclaims_aspx
         div.ClientIDMode = ClientIDMode.Static
         Dim parser As IParserAccessor = div
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                    " & vbCrLf & "                            0" & vbCrLf & "                                "))
-        result = div
-        Return result
+        Return div
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControldivFullReq() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim div As HtmlGenericControl = New HtmlGenericControl("div")
         divFullReq = div
         div.TemplateControl = Me
@@ -347,13 +334,11 @@ Partial Public Class insurance_submissionclaims_aspx
         div.ClientIDMode = ClientIDMode.Static
         Dim parser As IParserAccessor = div
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                    0" & vbCrLf & "                                "))
-        result = div
-        Return result
+        Return div
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControldivtotReq() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim div As HtmlGenericControl = New HtmlGenericControl("div")
         divtotReq = div
         div.TemplateControl = Me
@@ -362,56 +347,47 @@ Partial Public Class insurance_submissionclaims_aspx
         div.ClientIDMode = ClientIDMode.Static
         Dim parser As IParserAccessor = div
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                    0" & vbCrLf & "                                "))
-        result = div
-        Return result
+        Return div
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhdnpartial() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim hidden As HtmlInputHidden = New HtmlInputHidden()
         hdnpartial = hidden
         hidden.TemplateControl = Me
         DirectCast(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
         hidden.ID = "hdnpartial"
-        result = hidden
-        Return result
+        Return hidden
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhdnverified() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim hidden As HtmlInputHidden = New HtmlInputHidden()
         hdnverified = hidden
         hidden.TemplateControl = Me
         DirectCast(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
         hidden.ID = "hdnverified"
-        result = hidden
-        Return result
+        Return hidden
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhdnnonverified() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim hidden As HtmlInputHidden = New HtmlInputHidden()
         hdnnonverified = hidden
         hidden.TemplateControl = Me
         DirectCast(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
         hidden.ID = "hdnnonverified"
-        result = hidden
-        Return result
+        Return hidden
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhdntot() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim hidden As HtmlInputHidden = New HtmlInputHidden()
         hdntot = hidden
         hidden.TemplateControl = Me
         DirectCast(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
         hidden.ID = "hdntot"
-        result = hidden
-        Return result
+        Return hidden
     End Function
 
     <DebuggerNonUserCode()>
@@ -448,14 +424,12 @@ Partial Public Class insurance_submissionclaims_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlUpdatePanel3() As UpdatePanel
-        Dim result As UpdatePanel
         Dim panel As UpdatePanel = New UpdatePanel()
         UpdatePanel3 = panel
         panel.TemplateControl = Me
         panel.ContentTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control131))
         panel.ID = "UpdatePanel3"
-        result = panel
-        Return result
+        Return panel
     End Function
 
     <DebuggerNonUserCode()>
@@ -466,19 +440,16 @@ Partial Public Class insurance_submissionclaims_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlupdateProgress1() As UpdateProgress
-        Dim result As UpdateProgress
         Dim progress As UpdateProgress = New UpdateProgress()
         updateProgress1 = progress
         progress.TemplateControl = Me
         progress.ProgressTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control132))
         progress.ID = "updateProgress1"
-        result = progress
-        Return result
+        Return progress
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlSearchListDiv() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim div As HtmlGenericControl = New HtmlGenericControl("div")
         SearchListDiv = div
         div.TemplateControl = Me
@@ -486,13 +457,11 @@ Partial Public Class insurance_submissionclaims_aspx
         DirectCast(div, IAttributeAccessor).SetAttribute("style", "display: none; height: 500px;")
         Dim parser As IParserAccessor = div
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                <div id=""divPatientGrid"" style=""overflow: auto; width: 100%; height: 500px; padding: 15px 0px 0px 0px;"">" & vbCrLf & "                </div>" & vbCrLf & "            "))
-        result = div
-        Return result
+        Return div
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlimgPhoto() As HtmlImage
-        Dim result As HtmlImage
         Dim image As HtmlImage = New HtmlImage()
         imgPhoto = image
         image.TemplateControl = Me
@@ -500,13 +469,11 @@ Partial Public Class insurance_submissionclaims_aspx
         image.ID = "imgPhoto"
         DirectCast(image, IAttributeAccessor).SetAttribute("class", "LGShadow LGBorder")
         DirectCast(image, IAttributeAccessor).SetAttribute("style", "padding: 4px; border-color: rgb(168, 168, 168); height: 100px;")
-        result = image
-        Return result
+        Return image
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControllblSelect() As Label
-        Dim result As Label
         Dim selectLabel As Label = New Label()
         lblSelect = selectLabel
         selectLabel.TemplateControl = Me
@@ -514,8 +481,7 @@ Partial Public Class insurance_submissionclaims_aspx
         selectLabel.ID = "lblSelect"
         selectLabel.CssClass = "chkSelector"
         selectLabel.Text = "Select All"
-        result = selectLabel
-        Return result
+        Return selectLabel
     End Function
 End Class
 End Namespace

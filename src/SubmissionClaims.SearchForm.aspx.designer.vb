@@ -25,33 +25,28 @@ Partial Public Class insurance_submissionclaims_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlbtnNewClear() As Button
-        Dim result As Button
         Dim button As Button = New Button()
         btnNewClear = button
         button.TemplateControl = Me
         button.ApplyStyleSheetSkin(Me)
         button.ID = "btnNewClear"
         button.ClientIDMode = ClientIDMode.Static
-        result = button
-        Return result
+        Return button
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control3() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim span As HtmlGenericControl = New HtmlGenericControl("span")
         span.TemplateControl = Me
         DirectCast(span, IAttributeAccessor).SetAttribute("class", "InsLabel")
         DirectCast(span, IAttributeAccessor).SetAttribute("style", "margin-left: 10px;")
         Dim parser As IParserAccessor = span
         parser.AddParsedSubObject(New LiteralControl("TPA Name "))
-        result = span
-        Return result
+        Return span
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlDiv_TPAName() As HtmlInputText
-        Dim result As HtmlInputText
         Dim input As HtmlInputText = New HtmlInputText()
         Div_TPAName = input
         input.TemplateControl = Me
@@ -61,39 +56,33 @@ Partial Public Class insurance_submissionclaims_aspx
         DirectCast(input, IAttributeAccessor).SetAttribute("tabindex", "4")
         DirectCast(input, IAttributeAccessor).SetAttribute("style", "width: 90%;")
         input.ID = "Div_TPAName"
-        result = input
-        Return result
+        Return input
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhidTPACode() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim hidden As HtmlInputHidden = New HtmlInputHidden()
         hidTPACode = hidden
         hidden.TemplateControl = Me
         DirectCast(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
         DirectCast(hidden, IAttributeAccessor).SetAttribute("class", "TPACODE")
         hidden.ID = "hidTPACode"
-        result = hidden
-        Return result
+        Return hidden
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control4() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim span As HtmlGenericControl = New HtmlGenericControl("span")
         span.TemplateControl = Me
         DirectCast(span, IAttributeAccessor).SetAttribute("class", "InsLabel")
         DirectCast(span, IAttributeAccessor).SetAttribute("style", "margin-left: 5px;")
         Dim parser As IParserAccessor = span
         parser.AddParsedSubObject(New LiteralControl("Insurance "))
-        result = span
-        Return result
+        Return span
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControltxtInsurance() As HtmlInputText
-        Dim result As HtmlInputText
         Dim input As HtmlInputText = New HtmlInputText()
         txtInsurance = input
         input.TemplateControl = Me
@@ -103,39 +92,33 @@ Partial Public Class insurance_submissionclaims_aspx
         DirectCast(input, IAttributeAccessor).SetAttribute("tabindex", "5")
         DirectCast(input, IAttributeAccessor).SetAttribute("style", "width: 90%")
         input.ID = "txtInsurance"
-        result = input
-        Return result
+        Return input
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhidInsCode() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim hidden As HtmlInputHidden = New HtmlInputHidden()
         hidInsCode = hidden
         hidden.TemplateControl = Me
         DirectCast(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
         DirectCast(hidden, IAttributeAccessor).SetAttribute("class", "INSCODE")
         hidden.ID = "hidInsCode"
-        result = hidden
-        Return result
+        Return hidden
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control5() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim span As HtmlGenericControl = New HtmlGenericControl("span")
         span.TemplateControl = Me
         DirectCast(span, IAttributeAccessor).SetAttribute("class", "InsLabel")
         DirectCast(span, IAttributeAccessor).SetAttribute("style", "margin-left: 5px;")
         Dim parser As IParserAccessor = span
         parser.AddParsedSubObject(New LiteralControl("Customer "))
-        result = span
-        Return result
+        Return span
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControltxtcustomer() As HtmlInputText
-        Dim result As HtmlInputText
         Dim input As HtmlInputText = New HtmlInputText()
         txtcustomer = input
         input.TemplateControl = Me
@@ -145,39 +128,33 @@ Partial Public Class insurance_submissionclaims_aspx
         DirectCast(input, IAttributeAccessor).SetAttribute("tabindex", "5")
         DirectCast(input, IAttributeAccessor).SetAttribute("style", "width: 96%")
         input.ID = "txtcustomer"
-        result = input
-        Return result
+        Return input
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhidcustCode() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim hidden As HtmlInputHidden = New HtmlInputHidden()
         hidcustCode = hidden
         hidden.TemplateControl = Me
         DirectCast(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
         DirectCast(hidden, IAttributeAccessor).SetAttribute("class", "CUSTCODE")
         hidden.ID = "hidcustCode"
-        result = hidden
-        Return result
+        Return hidden
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control6() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim span As HtmlGenericControl = New HtmlGenericControl("span")
         span.TemplateControl = Me
         DirectCast(span, IAttributeAccessor).SetAttribute("class", "InsLabel")
         DirectCast(span, IAttributeAccessor).SetAttribute("style", "margin-left: 5px;")
         Dim parser As IParserAccessor = span
         parser.AddParsedSubObject(New LiteralControl("Bill From "))
-        result = span
-        Return result
+        Return span
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlFDate() As HtmlInputText
-        Dim result As HtmlInputText
         Dim input As HtmlInputText = New HtmlInputText()
         FDate = input
         input.TemplateControl = Me
@@ -191,13 +168,11 @@ Partial Public Class insurance_submissionclaims_aspx
         input.Name = "name0"
         input.ClientIDMode = ClientIDMode.Static
         input.Value = ""
-        result = input
-        Return result
+        Return input
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControltxtdateformat() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim input As HtmlInputHidden = New HtmlInputHidden()
         txtdateformat = input
         input.TemplateControl = Me
@@ -210,26 +185,22 @@ Partial Public Class insurance_submissionclaims_aspx
         input.Name = "name0"
         input.ClientIDMode = ClientIDMode.Static
         input.Value = ""
-        result = input
-        Return result
+        Return input
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control7() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim span As HtmlGenericControl = New HtmlGenericControl("span")
         span.TemplateControl = Me
         DirectCast(span, IAttributeAccessor).SetAttribute("class", "InsLabel")
         DirectCast(span, IAttributeAccessor).SetAttribute("style", "margin-left: 5px;")
         Dim parser As IParserAccessor = span
         parser.AddParsedSubObject(New LiteralControl("To "))
-        result = span
-        Return result
+        Return span
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlTDate() As HtmlInputText
-        Dim result As HtmlInputText
         Dim input As HtmlInputText = New HtmlInputText()
         TDate = input
         input.TemplateControl = Me
@@ -243,26 +214,22 @@ Partial Public Class insurance_submissionclaims_aspx
         input.Name = "name1"
         input.ClientIDMode = ClientIDMode.Static
         input.Value = ""
-        result = input
-        Return result
+        Return input
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control8() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim span As HtmlGenericControl = New HtmlGenericControl("span")
         span.TemplateControl = Me
         DirectCast(span, IAttributeAccessor).SetAttribute("class", "InsLabel")
         DirectCast(span, IAttributeAccessor).SetAttribute("style", "margin-left: 7px;")
         Dim parser As IParserAccessor = span
         parser.AddParsedSubObject(New LiteralControl("Search "))
-        result = span
-        Return result
+        Return span
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlddlSearch() As DropDownList
-        Dim result As DropDownList
         Dim list As DropDownList = New DropDownList()
         ddlSearch = list
         list.TemplateControl = Me
@@ -271,26 +238,22 @@ Partial Public Class insurance_submissionclaims_aspx
         list.Items.Add(New ListItem("Patient ID", "PatientNo"))
         list.Items.Add(New ListItem("Patient Name", "PatientName"))
         list.Items.Add(New ListItem("Bill #", "BillNo"))
-        result = list
-        Return result
+        Return list
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControllblSearch() As Label
-        Dim result As Label
         Dim label As Label = New Label()
         lblSearch = label
         label.TemplateControl = Me
         label.ApplyStyleSheetSkin(Me)
         label.ID = "lblSearch"
         DirectCast(label, IAttributeAccessor).SetAttribute("class", "InsLabel")
-        result = label
-        Return result
+        Return label
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControltxtSearch() As TextBox
-        Dim result As TextBox
         Dim box As TextBox = New TextBox()
         txtSearch = box
         box.TemplateControl = Me
@@ -299,26 +262,22 @@ Partial Public Class insurance_submissionclaims_aspx
         box.MaxLength = 100
         box.Width = New Unit(100.0R, UnitType.Percentage)
         DirectCast(box, IAttributeAccessor).SetAttribute("onkeypress", "return OnSearch();")
-        result = box
-        Return result
+        Return box
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control13() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim span As HtmlGenericControl = New HtmlGenericControl("span")
         span.TemplateControl = Me
         DirectCast(span, IAttributeAccessor).SetAttribute("class", "InsLabel")
         DirectCast(span, IAttributeAccessor).SetAttribute("style", "width: 30px; margin-left: 7px;")
         Dim parser As IParserAccessor = span
         parser.AddParsedSubObject(New LiteralControl("Type: "))
-        result = span
-        Return result
+        Return span
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlrdSubtype() As RadioButtonList
-        Dim result As RadioButtonList
         Dim list As RadioButtonList = New RadioButtonList()
         rdSubtype = list
         list.TemplateControl = Me
@@ -328,26 +287,22 @@ Partial Public Class insurance_submissionclaims_aspx
         list.Width = New Unit(199.0R, UnitType.Pixel)
         list.Items.Add(New ListItem("Submission", "S"))
         list.Items.Add(New ListItem("Resubmission", "R"))
-        result = list
-        Return result
+        Return list
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhdnSubtype() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim hidden As HtmlInputHidden = New HtmlInputHidden()
         hdnSubtype = hidden
         hidden.TemplateControl = Me
         DirectCast(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
         DirectCast(hidden, IAttributeAccessor).SetAttribute("class", "hdnval")
         hidden.ID = "hdnSubtype"
-        result = hidden
-        Return result
+        Return hidden
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlchkIp() As CheckBox
-        Dim result As CheckBox
         Dim check As CheckBox = New CheckBox()
         chkIp = check
         check.TemplateControl = Me
@@ -356,13 +311,11 @@ Partial Public Class insurance_submissionclaims_aspx
         check.ID = "chkIp"
         check.Text = " &nbsp;IP"
         DirectCast(check, IAttributeAccessor).SetAttribute("Style", "border-radius: 10px 10px 10px 10px !important; padding-right: 10px !important; margin-left: 5px;")
-        result = check
-        Return result
+        Return check
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlchkPharmacy() As CheckBox
-        Dim result As CheckBox
         Dim check As CheckBox = New CheckBox()
         chkPharmacy = check
         check.TemplateControl = Me
@@ -371,13 +324,11 @@ Partial Public Class insurance_submissionclaims_aspx
         check.ID = "chkPharmacy"
         check.Text = " &nbsp;Pharmacy"
         DirectCast(check, IAttributeAccessor).SetAttribute("Style", "border-radius: 10px 10px 10px 10px !important; padding-right: 10px !important; margin-left: 5px;")
-        result = check
-        Return result
+        Return check
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlchkOP() As CheckBox
-        Dim result As CheckBox
         Dim check As CheckBox = New CheckBox()
         chkOP = check
         check.TemplateControl = Me
@@ -386,13 +337,11 @@ Partial Public Class insurance_submissionclaims_aspx
         check.ID = "chkOP"
         check.Text = " &nbsp;OP"
         DirectCast(check, IAttributeAccessor).SetAttribute("Style", "border-radius: 10px 10px 10px 10px !important; padding-right: 10px !important; margin-left: 5px; !important")
-        result = check
-        Return result
+        Return check
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlchkBilling() As CheckBox
-        Dim result As CheckBox
         Dim check As CheckBox = New CheckBox()
         chkBilling = check
         check.TemplateControl = Me
@@ -401,13 +350,11 @@ Partial Public Class insurance_submissionclaims_aspx
         check.ID = "chkBilling"
         check.Text = " &nbsp;Billing"
         DirectCast(check, IAttributeAccessor).SetAttribute("Style", "border-radius: 10px 10px 10px 10px !important; padding-right: 10px !important; margin-left: 5px; !important")
-        result = check
-        Return result
+        Return check
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlbtnSearch() As HtmlInputButton
-        Dim result As HtmlInputButton
         Dim button As HtmlInputButton = New HtmlInputButton("button")
         btnSearch = button
         button.TemplateControl = Me
@@ -418,26 +365,22 @@ Partial Public Class insurance_submissionclaims_aspx
         DirectCast(button, IAttributeAccessor).SetAttribute("class", "Search NewButton")
         DirectCast(button, IAttributeAccessor).SetAttribute("style", "width: 92px; float: left; margin-top: 1px;")
         button.Value = "Search [Alt+R]"
-        result = button
-        Return result
+        Return button
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlbtnNewSearch() As Button
-        Dim result As Button
         Dim button As Button = New Button()
         btnNewSearch = button
         button.TemplateControl = Me
         button.ApplyStyleSheetSkin(Me)
         button.ID = "btnNewSearch"
         button.ClientIDMode = ClientIDMode.Static
-        result = button
-        Return result
+        Return button
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlbtnClear() As HtmlInputButton
-        Dim result As HtmlInputButton
         Dim button As HtmlInputButton = New HtmlInputButton("button")
         btnClear = button
         button.TemplateControl = Me
@@ -448,34 +391,29 @@ Partial Public Class insurance_submissionclaims_aspx
         DirectCast(button, IAttributeAccessor).SetAttribute("class", "Search NewButton")
         DirectCast(button, IAttributeAccessor).SetAttribute("style", "width: 82px; margin-left: 17px; float: left; margin-top: 1px;")
         button.Value = "Clear [Alt+C]"
-        result = button
-        Return result
+        Return button
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhdnSearchMode() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim hidden As HtmlInputHidden = New HtmlInputHidden()
         hdnSearchMode = hidden
         hidden.TemplateControl = Me
         DirectCast(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
         DirectCast(hidden, IAttributeAccessor).SetAttribute("class", "HDNSEARCHMODE")
         hidden.ID = "hdnSearchMode"
-        result = hidden
-        Return result
+        Return hidden
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhdnIndex() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim hidden As HtmlInputHidden = New HtmlInputHidden()
         hdnIndex = hidden
         hidden.TemplateControl = Me
         DirectCast(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
         DirectCast(hidden, IAttributeAccessor).SetAttribute("class", "hdnIndex")
         hidden.ID = "hdnIndex"
-        result = hidden
-        Return result
+        Return hidden
     End Function
 End Class
 End Namespace

@@ -7,7 +7,6 @@ Partial Public Class insurance_submissionclaims_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlbtnGenerate() As System.Web.UI.WebControls.Button
-        Dim result As System.Web.UI.WebControls.Button
         Dim button As System.Web.UI.WebControls.Button = New System.Web.UI.WebControls.Button()
         ' The field is assigned before configuration so the code-behind works with this same
         ' instance.
@@ -21,8 +20,7 @@ Partial Public Class insurance_submissionclaims_aspx
         button.ID = "btnGenerate"
         DirectCast(button, System.Web.UI.IAttributeAccessor).SetAttribute("Style", "width: 120px; top: 0px; left: 0px;")
         DirectCast(button, System.Web.UI.IAttributeAccessor).SetAttribute("class", "NewButton")
-        result = button
-        Return result
+        Return button
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
@@ -43,7 +41,6 @@ Partial Public Class insurance_submissionclaims_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlUpdatePanelFooter() As System.Web.UI.UpdatePanel
-        Dim result As System.Web.UI.UpdatePanel
         Dim panel As System.Web.UI.UpdatePanel = New System.Web.UI.UpdatePanel()
         UpdatePanelFooter = panel
         panel.TemplateControl = Me
@@ -51,8 +48,7 @@ Partial Public Class insurance_submissionclaims_aspx
         ' btnGenerate and lblSelect stay Nothing until then.
         panel.ContentTemplate = New System.Web.UI.CompiledTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf __BuildControl__control133))
         panel.ID = "UpdatePanelFooter"
-        result = panel
-        Return result
+        Return panel
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
