@@ -801,11 +801,7 @@ Partial Public Class insurance_submissionclaims_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Sub __BuildControl__control67(ByVal __ctrl As System.Web.UI.WebControls.TableItemStyle)
 
-        Dim __styleCtrl As System.Web.UI.WebControls.TableItemStyle
-
-        __styleCtrl = __ctrl
-
-        __styleCtrl.Height = New System.Web.UI.WebControls.Unit(30, System.Web.UI.WebControls.UnitType.Pixel)
+        __ctrl.Height = New System.Web.UI.WebControls.Unit(30, System.Web.UI.WebControls.UnitType.Pixel)
 
     End Sub
 
@@ -818,11 +814,7 @@ Partial Public Class insurance_submissionclaims_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Sub __BuildControl__control68(ByVal __ctrl As System.Web.UI.WebControls.TableItemStyle)
 
-        Dim __styleCtrl As System.Web.UI.WebControls.TableItemStyle
-
-        __styleCtrl = __ctrl
-
-        __styleCtrl.Height = New System.Web.UI.WebControls.Unit(30, System.Web.UI.WebControls.UnitType.Pixel)
+        __ctrl.Height = New System.Web.UI.WebControls.Unit(30, System.Web.UI.WebControls.UnitType.Pixel)
 
     End Sub
 
@@ -835,11 +827,7 @@ Partial Public Class insurance_submissionclaims_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Sub __BuildControl__control69(ByVal __ctrl As System.Web.UI.WebControls.TableItemStyle)
 
-        Dim __styleCtrl As System.Web.UI.WebControls.TableItemStyle
-
-        __styleCtrl = __ctrl
-
-        __styleCtrl.Height = New System.Web.UI.WebControls.Unit(30, System.Web.UI.WebControls.UnitType.Pixel)
+        __ctrl.Height = New System.Web.UI.WebControls.Unit(30, System.Web.UI.WebControls.UnitType.Pixel)
 
     End Sub
 
@@ -869,11 +857,7 @@ Partial Public Class insurance_submissionclaims_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Sub __BuildControl__control71(ByVal __ctrl As System.Web.UI.WebControls.TableItemStyle)
 
-        Dim __styleCtrl As System.Web.UI.WebControls.TableItemStyle
-
-        __styleCtrl = __ctrl
-
-        __styleCtrl.CssClass = "pgr"
+        __ctrl.CssClass = "pgr"
 
     End Sub
 
@@ -934,11 +918,7 @@ Partial Public Class insurance_submissionclaims_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Sub __BuildControl__control76(ByVal __ctrl As System.Web.UI.WebControls.TableItemStyle)
 
-        Dim __styleCtrl As System.Web.UI.WebControls.TableItemStyle
-
-        __styleCtrl = __ctrl
-
-        __styleCtrl.Width = New System.Web.UI.WebControls.Unit(5, System.Web.UI.WebControls.UnitType.Pixel)
+        __ctrl.Width = New System.Web.UI.WebControls.Unit(5, System.Web.UI.WebControls.UnitType.Pixel)
 
     End Sub
 
@@ -972,13 +952,9 @@ Partial Public Class insurance_submissionclaims_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Sub __BuildControl__control78(ByVal __ctrl As System.Web.UI.WebControls.TableItemStyle)
 
-        Dim __styleCtrl As System.Web.UI.WebControls.TableItemStyle
+        __ctrl.HorizontalAlign = System.Web.UI.WebControls.HorizontalAlign.Center
 
-        __styleCtrl = __ctrl
-
-        __styleCtrl.HorizontalAlign = System.Web.UI.WebControls.HorizontalAlign.Center
-
-        __styleCtrl.CssClass = "HDRCENTER"
+        __ctrl.CssClass = "HDRCENTER"
 
     End Sub
 
@@ -991,15 +967,11 @@ Partial Public Class insurance_submissionclaims_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Sub __BuildControl__control79(ByVal __ctrl As System.Web.UI.WebControls.TableItemStyle)
 
-        Dim __styleCtrl As System.Web.UI.WebControls.TableItemStyle
+        __ctrl.HorizontalAlign = System.Web.UI.WebControls.HorizontalAlign.Center
 
-        __styleCtrl = __ctrl
+        __ctrl.CssClass = ""
 
-        __styleCtrl.HorizontalAlign = System.Web.UI.WebControls.HorizontalAlign.Center
-
-        __styleCtrl.CssClass = ""
-
-        __styleCtrl.Width = New System.Web.UI.WebControls.Unit(5, System.Web.UI.WebControls.UnitType.Pixel)
+        __ctrl.Width = New System.Web.UI.WebControls.Unit(5, System.Web.UI.WebControls.UnitType.Pixel)
 
     End Sub
 
@@ -1036,13 +1008,9 @@ Partial Public Class insurance_submissionclaims_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Sub __BuildControl__control81(ByVal __ctrl As System.Web.UI.WebControls.TableItemStyle)
 
-        Dim __styleCtrl As System.Web.UI.WebControls.TableItemStyle
+        __ctrl.HorizontalAlign = System.Web.UI.WebControls.HorizontalAlign.Left
 
-        __styleCtrl = __ctrl
-
-        __styleCtrl.HorizontalAlign = System.Web.UI.WebControls.HorizontalAlign.Left
-
-        __styleCtrl.CssClass = "HDRLEFT"
+        __ctrl.CssClass = "HDRLEFT"
 
     End Sub
 
@@ -1055,13 +1023,9 @@ Partial Public Class insurance_submissionclaims_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Sub __BuildControl__control82(ByVal __ctrl As System.Web.UI.WebControls.TableItemStyle)
 
-        Dim __styleCtrl As System.Web.UI.WebControls.TableItemStyle
+        __ctrl.HorizontalAlign = System.Web.UI.WebControls.HorizontalAlign.Left
 
-        __styleCtrl = __ctrl
-
-        __styleCtrl.HorizontalAlign = System.Web.UI.WebControls.HorizontalAlign.Left
-
-        __styleCtrl.CssClass = ""
+        __ctrl.CssClass = ""
 
     End Sub
 
@@ -1098,13 +1062,9 @@ Partial Public Class insurance_submissionclaims_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Sub __BuildControl__control84(ByVal __ctrl As System.Web.UI.WebControls.TableItemStyle)
 
-        Dim __styleCtrl As System.Web.UI.WebControls.TableItemStyle
+        __ctrl.HorizontalAlign = System.Web.UI.WebControls.HorizontalAlign.Left
 
-        __styleCtrl = __ctrl
-
-        __styleCtrl.HorizontalAlign = System.Web.UI.WebControls.HorizontalAlign.Left
-
-        __styleCtrl.CssClass = "HDRLEFT"
+        __ctrl.CssClass = "HDRLEFT"
 
     End Sub
 
