@@ -13,8 +13,6 @@ Partial Public Class insurance_submissionclaims_aspx
     Private Sub __BuildControl__control72(ByVal columns As DataControlFieldCollection)
         Dim column1 As TemplateField = __BuildControl__control73()
         columns.Add(column1)
-        Dim column10, column11, column12, column13, column14, column15 As BoundField
-        Dim column16 As TemplateField
         Dim column2 As BoundField = __BuildControl__control77()
         columns.Add(column2)
         Dim column3 As BoundField = __BuildControl__control80()
@@ -31,19 +29,19 @@ Partial Public Class insurance_submissionclaims_aspx
         columns.Add(column8)
         Dim column9 As BoundField = __BuildControl__control98()
         columns.Add(column9)
-        column10 = __BuildControl__control101()
+        Dim column10 As BoundField = __BuildControl__control101()
         columns.Add(column10)
-        column11 = __BuildControl__control104()
+        Dim column11 As BoundField = __BuildControl__control104()
         columns.Add(column11)
-        column12 = __BuildControl__control107()
+        Dim column12 As BoundField = __BuildControl__control107()
         columns.Add(column12)
-        column13 = __BuildControl__control110()
+        Dim column13 As BoundField = __BuildControl__control110()
         columns.Add(column13)
-        column14 = __BuildControl__control113()
+        Dim column14 As BoundField = __BuildControl__control113()
         columns.Add(column14)
-        column15 = __BuildControl__control116()
+        Dim column15 As BoundField = __BuildControl__control116()
         columns.Add(column15)
-        column16 = __BuildControl__control119()
+        Dim column16 As TemplateField = __BuildControl__control119()
         columns.Add(column16)
     End Sub
 
@@ -60,15 +58,8 @@ Partial Public Class insurance_submissionclaims_aspx
         grid.AutoGenerateColumns = False
         DirectCast(grid, IAttributeAccessor).SetAttribute("Style", "margin-top: 0px")
         grid.GridLines = GridLines.None
-        Dim widthTarget As GridView = grid
-        Dim gridWidth As Unit = New Unit(100.0R, UnitType.Percentage)
-        widthTarget.Width = gridWidth
-        Dim keysTarget As GridView = grid
-        Dim keyNames As String() = New String(2) {}
-        keyNames(0) = "OPC_SLNO"
-        keyNames(1) = "OPNO"
-        keyNames(2) = "INSSLNO"
-        keysTarget.DataKeyNames = keyNames
+        grid.Width = New Unit(100.0R, UnitType.Percentage)
+        grid.DataKeyNames = New String() {"OPC_SLNO", "OPNO", "INSSLNO"}
         __BuildControl__control67(grid.RowStyle)
         __BuildControl__control68(grid.AlternatingRowStyle)
         __BuildControl__control69(grid.HeaderStyle)

@@ -9,10 +9,7 @@ Partial Public Class insurance_submissionclaims_aspx
         AppRelativeVirtualPath = "~/Insurance/SubmissionClaims.aspx"
         If Not __initialized Then
             __stringResource = Me.ReadStringResource()
-            Dim dependencies As String() = New String(1) {}
-            dependencies(0) = "~/Insurance/SubmissionClaims.aspx"
-            dependencies(1) = "~/Insurance/InsHome.master"
-            __fileDependencies = Me.GetWrappedFileDependencies(dependencies)
+            __fileDependencies = Me.GetWrappedFileDependencies(New String() {"~/Insurance/SubmissionClaims.aspx", "~/Insurance/InsHome.master"})
             __initialized = True
         End If
     End Sub

@@ -117,8 +117,7 @@ Partial Public Class insurance_submissionclaims_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Public Overrides Function GetTypeHashCode() As Integer
-        Dim hashCode As Integer = -9395937
-        Return hashCode
+        Return -9395937
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
