@@ -17,8 +17,8 @@ Partial Public Class insurance_submissionclaims_aspx
 
         ctrl.TemplateControl = Me
 
-        ctrl.SetStaticString(0, Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                <td style="""&"width: 6%;"""&" align="&"""right"""&">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    ")
-        ctrl.SetStaticString(1, Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    ")
+        ctrl.SetStaticString(0, vbCrLf & "                                                </td>" & vbCrLf & "                                                <td style=""width: 6%;"" align=""right"">" & vbCrLf & "                                                    ")
+        ctrl.SetStaticString(1, vbCrLf & "                                                    ")
         AddHandler ctrl.DataBinding, AddressOf Me.__DataBind__control54
 
         Return ctrl
@@ -102,8 +102,8 @@ Partial Public Class insurance_submissionclaims_aspx
 
         ctrl.TemplateControl = Me
 
-        ctrl.SetStaticString(0, Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                <td style="""&"width: 6%;padding-right: 5px;"""&" align="&"""right"""&">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    ")
-        ctrl.SetStaticString(1, Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    ")
+        ctrl.SetStaticString(0, vbCrLf & "                                                </td>" & vbCrLf & "                                                <td style=""width: 6%;padding-right: 5px;"" align=""right"">" & vbCrLf & "                                                    ")
+        ctrl.SetStaticString(1, vbCrLf & "                                                    ")
         AddHandler ctrl.DataBinding, AddressOf Me.__DataBind__control56
 
         Return ctrl
@@ -187,8 +187,8 @@ Partial Public Class insurance_submissionclaims_aspx
 
         ctrl.TemplateControl = Me
 
-        ctrl.SetStaticString(0, Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                <td style="""&"width: 5%; display: none;"""&" align="&"""right"""&">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    ")
-        ctrl.SetStaticString(1, Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    ")
+        ctrl.SetStaticString(0, vbCrLf & vbCrLf & "                                                </td>" & vbCrLf & "                                                " & vbCrLf & "                                                <td style=""width: 5%; display: none;"" align=""right"">" & vbCrLf & "                                                    ")
+        ctrl.SetStaticString(1, vbCrLf & "                                                    ")
         AddHandler ctrl.DataBinding, AddressOf Me.__DataBind__control58
 
         Return ctrl
@@ -315,8 +315,8 @@ Partial Public Class insurance_submissionclaims_aspx
 
         ctrl.TemplateControl = Me
 
-        ctrl.SetStaticString(0, Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                <td style="""&"width: 5%; display: none;"""&" align="&"""right"""&">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    ")
-        ctrl.SetStaticString(1, Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    ")
+        ctrl.SetStaticString(0, vbCrLf & "                                                </td>" & vbCrLf & "                                                " & vbCrLf & "                                                <td style=""width: 5%; display: none;"" align=""right"">" & vbCrLf & "                                                    ")
+        ctrl.SetStaticString(1, vbCrLf & "                                                    ")
         AddHandler ctrl.DataBinding, AddressOf Me.__DataBind__control61
 
         Return ctrl
@@ -398,8 +398,8 @@ Partial Public Class insurance_submissionclaims_aspx
 
         ctrl = New System.Web.UI.DataBoundLiteralControl(2, 1)
 
-        ctrl.SetStaticString(0, Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    ")
-        ctrl.SetStaticString(1, Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    ")
+        ctrl.SetStaticString(0, vbCrLf & "                                                    ")
+        ctrl.SetStaticString(1, vbCrLf & "                                                    ")
         AddHandler ctrl.DataBinding, AddressOf Me.__DataBind__control64
 
         Return ctrl
@@ -548,7 +548,7 @@ Partial Public Class insurance_submissionclaims_aspx
 
         __parser.AddParsedSubObject(__ctrl2)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                    "))
 
         Dim __ctrl3 As System.Web.UI.HtmlControls.HtmlInputHidden
 
@@ -568,7 +568,7 @@ Partial Public Class insurance_submissionclaims_aspx
 
         __parser.AddParsedSubObject(__ctrl5)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                    "))
 
         Dim __ctrl6 As System.Web.UI.HtmlControls.HtmlInputHidden
 
@@ -624,7 +624,7 @@ Partial Public Class insurance_submissionclaims_aspx
 
         __parser.AddParsedSubObject(__ctrl14)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                </td>" & vbCrLf & "                                                "))
 
         Dim __ctrl15 As System.Web.UI.HtmlControls.HtmlTableCell
 
@@ -632,7 +632,7 @@ Partial Public Class insurance_submissionclaims_aspx
 
         __parser.AddParsedSubObject(__ctrl15)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                "))
 
         Dim __ctrl16 As System.Web.UI.HtmlControls.HtmlTableCell
 
@@ -640,7 +640,7 @@ Partial Public Class insurance_submissionclaims_aspx
 
         __parser.AddParsedSubObject(__ctrl16)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                "))
 
         Dim __ctrl17 As System.Web.UI.HtmlControls.HtmlTableCell
 
@@ -648,7 +648,7 @@ Partial Public Class insurance_submissionclaims_aspx
 
         __parser.AddParsedSubObject(__ctrl17)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                "))
 
         Dim __ctrl18 As System.Web.UI.HtmlControls.HtmlTableCell
 
@@ -716,7 +716,7 @@ Partial Public Class insurance_submissionclaims_aspx
 
         __parser.AddParsedSubObject(__ctrl28)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                    "))
 
         Dim __ctrl29 As System.Web.UI.HtmlControls.HtmlInputHidden
 
@@ -736,7 +736,7 @@ Partial Public Class insurance_submissionclaims_aspx
 
         __parser.AddParsedSubObject(__ctrl31)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                </td>" & vbCrLf & "                                                "))
 
         Dim __ctrl32 As System.Web.UI.HtmlControls.HtmlTableCell
 
@@ -744,7 +744,7 @@ Partial Public Class insurance_submissionclaims_aspx
 
         __parser.AddParsedSubObject(__ctrl32)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                            </tr>" & vbCrLf & "                                        "))
 
     End Sub
 
@@ -759,7 +759,7 @@ Partial Public Class insurance_submissionclaims_aspx
 
         Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </tbody> </table>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                            </tbody> </table>" & vbCrLf & "                                        "))
 
     End Sub
 
@@ -897,7 +897,7 @@ Partial Public Class insurance_submissionclaims_aspx
 
         Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                        "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                        "))
 
         Dim __ctrl1 As System.Web.UI.WebControls.CheckBox
 
@@ -905,7 +905,7 @@ Partial Public Class insurance_submissionclaims_aspx
 
         __parser.AddParsedSubObject(__ctrl1)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                    "))
 
     End Sub
 
