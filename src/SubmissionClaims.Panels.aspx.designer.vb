@@ -96,16 +96,16 @@ Partial Public Class insurance_submissionclaims_aspx
 
     <DebuggerNonUserCode()>
     Private Sub __BuildControl__control2(ByVal container As Control)
-        Dim genericControl3, genericControl6 As HtmlGenericControl
+        Dim tpaLabel, billFromLabel As HtmlGenericControl
         Dim fromDate As HtmlInputText
         Dim dateFormat As HtmlInputHidden
-        Dim genericControl7 As HtmlGenericControl
+        Dim billToLabel As HtmlGenericControl
         Dim toDate As HtmlInputText
-        Dim genericControl8 As HtmlGenericControl
+        Dim searchByLabel As HtmlGenericControl
         Dim searchList As DropDownList
         Dim searchLabel As Label
         Dim searchText As TextBox
-        Dim genericControl13 As HtmlGenericControl
+        Dim typeLabel As HtmlGenericControl
         Dim tpaName As HtmlInputText
         Dim subtypeList As RadioButtonList
         Dim subtypeHidden As HtmlInputHidden
@@ -114,20 +114,20 @@ Partial Public Class insurance_submissionclaims_aspx
         Dim newSearchButton As Button
         Dim clearButton As HtmlInputButton
         Dim searchModeHidden, tpaCodeHidden, indexHidden, printMNHidden, printSlNoHidden, printDetailsHidden, ptNoHidden, insCodeHidden, custCodeHidden, tpCodeHidden, checkHidden, decimalHidden As HtmlInputHidden
-        Dim genericControl4 As HtmlGenericControl
+        Dim insuranceLabel As HtmlGenericControl
         Dim ptHidden As HtmlInputHidden
         Dim messageButton As Button
-        Dim genericControl17, genericControl18, contentClaimsDiv As HtmlGenericControl
+        Dim submissionHeading, resubmissionHeading, contentClaimsDiv As HtmlGenericControl
         Dim claimsPanel As UpdatePanel
         Dim insuranceText As HtmlInputText
         Dim insuranceCodeHidden As HtmlInputHidden
-        Dim genericControl5 As HtmlGenericControl
+        Dim customerLabel As HtmlGenericControl
         Dim customerText As HtmlInputText
         Dim customerCodeHidden As HtmlInputHidden
         Dim parser As IParserAccessor = container
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(78661, 325, True))
-        genericControl3 = __BuildControl__control3()
-        parser.AddParsedSubObject(genericControl3)
+        tpaLabel = __BuildControl__control3()
+        parser.AddParsedSubObject(tpaLabel)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                </td>" & vbCrLf & "                                <td style=""width: 15%"">" & vbCrLf & "                                    "))
         tpaName = __BuildControlDiv_TPAName()
         parser.AddParsedSubObject(tpaName)
@@ -135,8 +135,8 @@ Partial Public Class insurance_submissionclaims_aspx
         tpaCodeHidden = __BuildControlhidTPACode()
         parser.AddParsedSubObject(tpaCodeHidden)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                </td>" & vbCrLf & "                                <td style=""width: 7%"">" & vbCrLf & "                                    "))
-        genericControl4 = __BuildControl__control4()
-        parser.AddParsedSubObject(genericControl4)
+        insuranceLabel = __BuildControl__control4()
+        parser.AddParsedSubObject(insuranceLabel)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                </td>" & vbCrLf & "                                <td style=""width: 18%"">" & vbCrLf & "                                    "))
         insuranceText = __BuildControltxtInsurance()
         parser.AddParsedSubObject(insuranceText)
@@ -144,8 +144,8 @@ Partial Public Class insurance_submissionclaims_aspx
         insuranceCodeHidden = __BuildControlhidInsCode()
         parser.AddParsedSubObject(insuranceCodeHidden)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                </td>" & vbCrLf & "                                <td style=""width: 7%"">" & vbCrLf & "                                    "))
-        genericControl5 = __BuildControl__control5()
-        parser.AddParsedSubObject(genericControl5)
+        customerLabel = __BuildControl__control5()
+        parser.AddParsedSubObject(customerLabel)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                </td>" & vbCrLf & "                                <td style=""width: 18%"">" & vbCrLf & "                                    "))
         customerText = __BuildControltxtcustomer()
         parser.AddParsedSubObject(customerText)
@@ -153,8 +153,8 @@ Partial Public Class insurance_submissionclaims_aspx
         customerCodeHidden = __BuildControlhidcustCode()
         parser.AddParsedSubObject(customerCodeHidden)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                </td>" & vbCrLf & "                                <td style=""width: 6%"">" & vbCrLf & "                                    "))
-        genericControl6 = __BuildControl__control6()
-        parser.AddParsedSubObject(genericControl6)
+        billFromLabel = __BuildControl__control6()
+        parser.AddParsedSubObject(billFromLabel)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                </td>" & vbCrLf & "                                <td style=""width: 5%"">" & vbCrLf & "                                    "))
         fromDate = __BuildControlFDate()
         parser.AddParsedSubObject(fromDate)
@@ -162,14 +162,14 @@ Partial Public Class insurance_submissionclaims_aspx
         dateFormat = __BuildControltxtdateformat()
         parser.AddParsedSubObject(dateFormat)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & vbCrLf & "                                </td>" & vbCrLf & "                                <td style=""width: 3%"">" & vbCrLf & "                                    "))
-        genericControl7 = __BuildControl__control7()
-        parser.AddParsedSubObject(genericControl7)
+        billToLabel = __BuildControl__control7()
+        parser.AddParsedSubObject(billToLabel)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                </td>" & vbCrLf & "                                <td style=""width: 5%"">" & vbCrLf & "                                    "))
         toDate = __BuildControlTDate()
         parser.AddParsedSubObject(toDate)
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(78986, 674, True))
-        genericControl8 = __BuildControl__control8()
-        parser.AddParsedSubObject(genericControl8)
+        searchByLabel = __BuildControl__control8()
+        parser.AddParsedSubObject(searchByLabel)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                </td>" & vbCrLf & "                                                <td style=""width: 15%"">" & vbCrLf & "                                                    "))
         searchList = __BuildControlddlSearch()
         parser.AddParsedSubObject(searchList)
@@ -180,8 +180,8 @@ Partial Public Class insurance_submissionclaims_aspx
         searchText = __BuildControltxtSearch()
         parser.AddParsedSubObject(searchText)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                    " & vbCrLf & "                                                </td>" & vbCrLf & vbCrLf & "                                                <td style=""width: 45%"">" & vbCrLf & vbCrLf & "                                                    "))
-        genericControl13 = __BuildControl__control13()
-        parser.AddParsedSubObject(genericControl13)
+        typeLabel = __BuildControl__control13()
+        parser.AddParsedSubObject(typeLabel)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                </td>" & vbCrLf & "                                                <td style=""width: 35%; margin-left: 10px;"" class=""ddlSubtype"">" & vbCrLf & "                                                    "))
         subtypeList = __BuildControlrdSubtype()
         parser.AddParsedSubObject(subtypeList)
@@ -249,11 +249,11 @@ Partial Public Class insurance_submissionclaims_aspx
         messageButton = __BuildControlMsgButton()
         parser.AddParsedSubObject(messageButton)
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(79959, 799, True))
-        genericControl17 = __BuildControl__control17()
-        parser.AddParsedSubObject(genericControl17)
+        submissionHeading = __BuildControl__control17()
+        parser.AddParsedSubObject(submissionHeading)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                    </td>" & vbCrLf & "                                    <td id=""tdResub"" style=""width: 50%; display: none;"">" & vbCrLf & "                                        "))
-        genericControl18 = __BuildControl__control18()
-        parser.AddParsedSubObject(genericControl18)
+        resubmissionHeading = __BuildControl__control18()
+        parser.AddParsedSubObject(resubmissionHeading)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                    </td>" & vbCrLf & "                                </tr>" & vbCrLf & "                            </table>" & vbCrLf & vbCrLf & "                            "))
         contentClaimsDiv = __BuildControlDivContentClaims()
         parser.AddParsedSubObject(contentClaimsDiv)
@@ -383,18 +383,18 @@ Partial Public Class insurance_submissionclaims_aspx
 
     <DebuggerNonUserCode()>
     Private Sub __BuildControl__control131(ByVal container As Control)
-        Dim highCount, lowCount, fullCount, totalCount As HtmlGenericControl
+        Dim partialCount, verifiedCount, nonVerifiedCount, totalCount As HtmlGenericControl
         Dim partialHidden, verifiedHidden, nonVerifiedHidden, totalHidden As HtmlInputHidden
         Dim parser As IParserAccessor = container
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(80758, 688, True))
-        highCount = __BuildControldivHigReq()
-        parser.AddParsedSubObject(highCount)
+        partialCount = __BuildControldivHigReq()
+        parser.AddParsedSubObject(partialCount)
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(81446, 280, True))
-        lowCount = __BuildControldivLowReq()
-        parser.AddParsedSubObject(lowCount)
+        verifiedCount = __BuildControldivLowReq()
+        parser.AddParsedSubObject(verifiedCount)
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(81726, 295, True))
-        fullCount = __BuildControldivFullReq()
-        parser.AddParsedSubObject(fullCount)
+        nonVerifiedCount = __BuildControldivFullReq()
+        parser.AddParsedSubObject(nonVerifiedCount)
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(82021, 285, True))
         totalCount = __BuildControldivtotReq()
         parser.AddParsedSubObject(totalCount)

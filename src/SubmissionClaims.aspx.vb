@@ -55,7 +55,7 @@ Partial Public Class insurance_submissionclaims_aspx
     Private Sub __BuildControlContent2(ByVal __ctrl As System.Web.UI.Control)
         Dim newClearButton As System.Web.UI.WebControls.Button
         Dim appSearchControl As System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim searchPanel As System.Web.UI.UpdatePanel
+        Dim summaryPanel As System.Web.UI.UpdatePanel
         Dim progress As System.Web.UI.UpdateProgress
         Dim searchListControl As System.Web.UI.HtmlControls.HtmlGenericControl
         Dim photo As System.Web.UI.HtmlControls.HtmlImage
@@ -72,8 +72,8 @@ Partial Public Class insurance_submissionclaims_aspx
         appSearchControl = __BuildControlAppSearch()
         parser.AddParsedSubObject(appSearchControl)
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "               " & vbCrLf & "            "))
-        searchPanel = __BuildControlUpdatePanel3()
-        parser.AddParsedSubObject(searchPanel)
+        summaryPanel = __BuildControlUpdatePanel3()
+        parser.AddParsedSubObject(summaryPanel)
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "            "))
         progress = __BuildControlupdateProgress1()
         parser.AddParsedSubObject(progress)
